@@ -1,0 +1,324 @@
+Option Explicit On 
+Friend Class Form1
+	Inherits System.Windows.Forms.Form
+	
+	'--------------------------------------------------------------------------
+	'  Class:	Form1				(This form is basically an enhanced data dialog.
+	'																The user selects the USB HID device to send to/read from.)
+	'--------------------------------------------------------------------------
+	
+	'--------------------------------------------------------------------------
+	'  Constants...
+	'--------------------------------------------------------------------------
+	Private Const MAX_DEVICES As Short = 10
+
+	''' <summary>
+	''' Nine Integer fields in this order. GetList receives DList(0) by reference and fills
+	''' consecutive elements, so adding, removing or reordering fields shifts every entry after the
+	''' first.
+	''' </summary>
+	Private Structure mdeviceList
+		Dim DeviceName As Integer
+		Dim Manufacturer As Integer
+		Dim SerialNumber As Integer
+		Dim VendorID As Integer
+		Dim ProductID As Integer
+		Dim InputReportLen As Integer
+		Dim OutputReportLen As Integer
+		Dim Interface_Renamed As Integer
+		Dim Collection As Integer
+	End Structure
+
+	'--------------------------------------------------------------------------
+	'  Variables...
+	'--------------------------------------------------------------------------
+	Dim StrDeviceName(MAX_DEVICES) As String
+	Dim StrManufacturer(MAX_DEVICES) As String
+	Dim StrSerialNumber(MAX_DEVICES) As String
+	Dim StrVendorID(MAX_DEVICES) As String
+	Dim StrProductID(MAX_DEVICES) As String
+	Dim StrInReportLen(MAX_DEVICES) As String
+	Dim StrOutReportLen(MAX_DEVICES) As String
+
+	Dim Interfaces(MAX_DEVICES) As Integer
+	Dim Collections(MAX_DEVICES) As Integer
+
+	Public VendorID As Integer
+	Public ProductID As Integer
+	Public Manufacturer As String
+	Public SerialNumber As String
+	Public DeviceName As String
+	Public InputReportLen As Integer
+	Public OutputReportLen As Integer
+	Public bAsync As Integer
+
+	Private Declare Function SetInstance Lib "UsbHidApi" (ByVal val_Renamed As Integer) As Integer
+
+	Private Declare Function GetLibVersion Lib "UsbHidApi.dll" (ByRef pBuf As String) As Integer
+	Private Declare Sub CloseWrite Lib "UsbHidApi.dll" ()
+	Private Declare Sub CloseRead Lib "UsbHidApi.dll" ()
+
+	Private Declare Function Read Lib "UsbHidApi.dll" (ByRef pBuf As Byte) As Integer
+	Private Declare Function Write2 Lib "UsbHidApi.dll" Alias "Write" (ByRef pBuf As Byte) As Integer
+
+	Private Declare Sub ShowVersion Lib "UsbHidApi.dll" ()
+	Private Declare Sub GetReportLengths Lib "UsbHidApi.dll" (ByRef inlen As Integer, ByRef outlen As Integer)
+
+	''' <summary>
+	''' A Declare with no Ansi or Unicode keyword marshals its String arguments as ANSI.
+	''' </summary>
+	Private Declare Function Open2 Lib "UsbHidApi.dll" Alias "Open" (ByVal VendorID As Integer, ByVal ProductID As Integer, ByRef Manufacturer As String, ByRef SerialNumber As String, ByRef DeviceName As String, ByVal bAsync As Integer) As Integer
+
+	Private Declare Function GetList Lib "UsbHidApi.dll" (ByVal VendorID As Integer, ByVal ProductID As Integer, ByRef Manufacturer As String, ByRef SerialNumber As String, ByRef DeviceName As String, ByRef DeviceList As mdeviceList, ByVal MaxDevices As Integer) As Integer
+
+	Private Declare Sub SetCollection Lib "UsbHidApi.dll" (ByVal col As System.Object)
+	Private Declare Function GetCollection Lib "UsbHidApi.dll" () As Integer
+	Private Declare Sub SetInterface Lib "UsbHidApi.dll" (ByVal iface As System.Object)
+	Private Declare Function GetInterface Lib "UsbHidApi.dll" () As Integer
+
+	Private Sub Command1_Click()
+		Dim I As Short
+		Dim NumDevices As Short
+		Dim ItemX As System.Windows.Forms.ListViewItem 'Listview.ListitemClass
+
+		OpenDev(0).Enabled = False
+		Me.DeviceList.Items.Clear()
+		NumDevices = GetDevices()
+		If NumDevices > 0 Then
+			For I = 0 To NumDevices - 1
+				ItemX = Me.DeviceList.Items.Add("hello")
+				ItemX.Text = StrDeviceName(I)
+                If (ItemX.SubItems.Count > 1) Then
+                    ItemX.SubItems.Item(1).Text = StrManufacturer(I)
+                Else
+                    ItemX.SubItems.Insert(1, New ListViewItem.ListViewSubItem(Nothing, StrManufacturer(I)))
+                End If
+                If (ItemX.SubItems.Count > 2) Then
+                    ItemX.SubItems.Item(2).Text = StrVendorID(I)
+                Else
+                    ItemX.SubItems.Insert(2, New ListViewItem.ListViewSubItem(Nothing, StrVendorID(I)))
+                End If
+                If (ItemX.SubItems.Count > 3) Then
+                    ItemX.SubItems.Item(3).Text = StrProductID(I)
+                Else
+                    ItemX.SubItems.Insert(3, New ListViewItem.ListViewSubItem(Nothing, StrProductID(I)))
+                End If
+                If (ItemX.SubItems.Count > 4) Then
+                    ItemX.SubItems.Item(4).Text = StrSerialNumber(I)
+                Else
+                    ItemX.SubItems.Insert(4, New ListViewItem.ListViewSubItem(Nothing, StrSerialNumber(I)))
+                End If
+                If (ItemX.SubItems.Count > 5) Then
+                    ItemX.SubItems.Item(5).Text = StrInReportLen(I)
+                Else
+                    ItemX.SubItems.Insert(5, New ListViewItem.ListViewSubItem(Nothing, StrInReportLen(I)))
+                End If
+                If (ItemX.SubItems.Count > 6) Then
+                    ItemX.SubItems.Item(6).Text = StrOutReportLen(I)
+                Else
+                    ItemX.SubItems.Insert(6, New ListViewItem.ListViewSubItem(Nothing, StrOutReportLen(I)))
+                End If
+            Next
+        End If
+	End Sub
+
+	''' <summary>
+	''' The list is filled before the form is first shown. If no device is found, the program ends
+	''' here.
+	''' </summary>
+	Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		MyRefreshCmd_Click(MyRefreshCmd, New System.EventArgs())
+	End Sub
+	
+	
+	Public Sub MyRefreshCmd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyRefreshCmd.Click
+		Dim I As Short
+		Dim NumDevices As Short
+		Dim ItemX As System.Windows.Forms.ListViewItem 'Listview.ListitemClass
+		
+		' Open stays disabled until a row is clicked. DeviceList_Click enables it again.
+		OpenDev(0).Enabled = False
+		Me.DeviceList.Items.Clear()
+		NumDevices = GetDevices()
+		If NumDevices > 0 Then
+			For I = 0 To NumDevices - 1
+				' A new item has exactly one subitem, its own text, so each Count test below is
+				' false and the Insert branch runs. Subitem indexes 1 to 6 must follow the column
+				' header order: manufacturer, vendor, product, serial, input length, output
+				' length.
+				ItemX = Me.DeviceList.Items.Add("hello")
+				ItemX.Text = StrDeviceName(I)
+                If (ItemX.SubItems.Count > 1) Then
+                    ItemX.SubItems.Item(1).Text = StrManufacturer(I)
+                Else
+                    ItemX.SubItems.Insert(1, New ListViewItem.ListViewSubItem(Nothing, StrManufacturer(I)))
+                End If
+                If (ItemX.SubItems.Count > 2) Then
+                    ItemX.SubItems.Item(2).Text = StrVendorID(I)
+                Else
+                    ItemX.SubItems.Insert(2, New ListViewItem.ListViewSubItem(Nothing, StrVendorID(I)))
+                End If
+                If (ItemX.SubItems.Count > 3) Then
+                    ItemX.SubItems.Item(3).Text = StrProductID(I)
+                Else
+                    ItemX.SubItems.Insert(3, New ListViewItem.ListViewSubItem(Nothing, StrProductID(I)))
+                End If
+                If (ItemX.SubItems.Count > 4) Then
+                    ItemX.SubItems.Item(4).Text = StrSerialNumber(I)
+                Else
+                    ItemX.SubItems.Insert(4, New ListViewItem.ListViewSubItem(Nothing, StrSerialNumber(I)))
+                End If
+                If (ItemX.SubItems.Count > 5) Then
+                    ItemX.SubItems.Item(5).Text = StrInReportLen(I)
+                Else
+                    ItemX.SubItems.Insert(5, New ListViewItem.ListViewSubItem(Nothing, StrInReportLen(I)))
+                End If
+                If (ItemX.SubItems.Count > 6) Then
+                    ItemX.SubItems.Item(6).Text = StrOutReportLen(I)
+                Else
+                    ItemX.SubItems.Insert(6, New ListViewItem.ListViewSubItem(Nothing, StrOutReportLen(I)))
+                End If
+            Next
+        End If
+	End Sub
+	
+	
+	''' <summary>
+	''' N is a row index and is used directly as an index into the Str arrays and into Interfaces
+	''' and Collections. This works only because a refresh clears the list and adds rows in slot
+	''' order 0, 1, 2 and so on.
+	''' </summary>
+	Private Sub OpenDev_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OpenDev.Click
+		Dim Index As Short = OpenDev.GetIndex(eventSender)
+		Dim N As Short
+		
+		'N = the currently chosen listview index in the device list box
+		N = DeviceList.FocusedItem().Index
+		If N < 0 Then
+			MsgBox("Invalid device index " & N) 'System error
+			Exit Sub
+		End If
+		
+		' Everything the dialog needs is copied into its fields before ShowDialog, and the dialog
+		' reads them after it opens.
+		Dialog1.Interface_Renamed = Interfaces(N)
+		Dialog1.Collection = Collections(N)
+		Dialog1.VendorID = Val(StrVendorID(N))
+		Dialog1.ProductID = Val(StrProductID(N))
+		Dialog1.SerialNumber = StrSerialNumber(N)
+		Dialog1.Manufacturer = StrManufacturer(N)
+		Dialog1.DeviceName = StrDeviceName(N)
+		Dialog1.OutputReportLen = Val(StrOutReportLen(N))
+		Dialog1.InputReportLen = Val(StrInReportLen(N))
+		Dialog1.ShowDialog() 'Show the form w/the data dialog
+		DeviceList.Focus()
+	End Sub
+
+	''' <summary>
+	''' End stops the process at once, and form closing events do not run.
+	''' </summary>
+	Private Sub Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cancel.Click
+		Dim Index As Short = Cancel.GetIndex(eventSender)
+		End
+	End Sub
+
+	Private Sub DeviceList_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DeviceList.Click
+		OpenDev(0).Enabled = True
+	End Sub
+
+	Private Function GetDevices() As Short
+		Dim DeviceCount As Short
+		Dim I As Short
+		Dim DList(MAX_DEVICES) As mdeviceList 'Enumerated device list
+		Dim LocalManufacturer(MAX_DEVICES) As System.Text.StringBuilder
+		Dim LocalSerialNumber(MAX_DEVICES) As System.Text.StringBuilder
+		Dim LocalDeviceName(MAX_DEVICES) As System.Text.StringBuilder
+		' Each name buffer starts as 50 spaces.
+		Dim LocalDevice As String = New String(" ", 50)
+		Dim LocalManu As String = New String(" ", 50)
+		Dim LocalSerial As String = New String(" ", 50)
+        Dim temp As Microsoft.VisualBasic.Compatibility.VB6.FixedLengthString = New Microsoft.VisualBasic.Compatibility.VB6.FixedLengthString(20)
+
+        Dim status As Integer
+		' The loop runs 0 to MAX_DEVICES, which covers all 11 buffers.
+		For I = 0 To MAX_DEVICES
+			LocalManufacturer(I) = New System.Text.StringBuilder
+			LocalDeviceName(I) = New System.Text.StringBuilder
+			LocalSerialNumber(I) = New System.Text.StringBuilder
+			LocalManufacturer(I).Length = 0
+			LocalDeviceName(I).Length = 0
+			LocalSerialNumber(I).Length = 0
+			LocalManufacturer(I).Append(LocalManu)
+			LocalDeviceName(I).Append(LocalDevice)
+			LocalSerialNumber(I).Append(LocalSerial)
+		Next
+		
+		status = SetInstance(0)
+		
+		' These values are stored in the public fields before the call, so they are still there
+		' after each refresh.
+		VendorID = &HFFFF
+		ProductID = &HFFFF
+		
+		For I = 0 To MAX_DEVICES
+			' Slots at or beyond the returned count keep these spaces. They are never shown
+			' because only the first DeviceCount rows are added.
+			StrDeviceName(I) = "                                                  "
+			StrManufacturer(I) = "                                                  "
+			StrSerialNumber(I) = "                                                  "
+			DList(I).DeviceName = MyStrPtr(LocalDeviceName(I).ToString())
+			DList(I).Manufacturer = MyStrPtr(LocalManufacturer(I).ToString())
+			DList(I).SerialNumber = MyStrPtr(LocalSerialNumber(I).ToString())
+		Next
+		
+		' GetList is told MAX_DEVICES (10) as its limit, although DList has 11 elements. The
+		' returned count decides how many slots below are read.
+		DeviceCount = GetList(VendorID, ProductID, Manufacturer, SerialNumber, DeviceName, DList(0), MAX_DEVICES)
+		' A count of zero or less ends the whole program, so callers of GetDevices never see 0
+		' returned.
+		If DeviceCount <= 0 Then
+			MsgBox("No USB HID devices found - terminating!")
+			End
+		End If
+		
+		For I = 0 To DeviceCount - 1
+			' Unicode.GetBytes yields two bytes per character and ASCII.GetString turns each byte
+			' back into one character. For example, "A" becomes bytes 41 00 and then "A" followed
+			' by a NUL, and a 50-character buffer becomes 100 characters.
+			LocalSerial = System.Text.UnicodeEncoding.ASCII.GetString(System.Text.UnicodeEncoding.Unicode.GetBytes(LocalSerialNumber(I).ToString))
+			LocalManu = System.Text.UnicodeEncoding.ASCII.GetString(System.Text.UnicodeEncoding.Unicode.GetBytes(LocalManufacturer(I).ToString))
+			LocalDevice = System.Text.UnicodeEncoding.ASCII.GetString(System.Text.UnicodeEncoding.Unicode.GetBytes(LocalDeviceName(I).ToString))
+			StrDeviceName(I) = LocalDevice
+			StrManufacturer(I) = LocalManu
+			StrSerialNumber(I) = LocalSerial
+			' Str puts a leading space before non-negative numbers, so 1240 becomes " 1240".
+			' OpenDev_Click turns the text back into a number with Val.
+			StrVendorID(I) = Str(DList(I).VendorID)
+			StrProductID(I) = Str(DList(I).ProductID)
+			StrInReportLen(I) = Str(DList(I).InputReportLen)
+			StrOutReportLen(I) = Str(DList(I).OutputReportLen)
+			Interfaces(I) = DList(I).Interface_Renamed
+			Collections(I) = DList(I).Collection
+        Next
+		
+		GetDevices = DeviceCount
+	End Function
+	
+	
+	''' <summary>
+	''' Returns the pinned address of obj as a 32-bit Integer. IntPtr.ToInt32 throws
+	''' OverflowException in a 64-bit process when the address does not fit.
+	''' </summary>
+	Private Function MyStrPtr(ByVal obj As System.Object) As Integer
+		Dim hThing As System.Runtime.InteropServices.GCHandle
+		Dim ptrThing As System.IntPtr
+		Dim iPtr As Integer
+		
+		hThing = System.Runtime.InteropServices.GCHandle.Alloc(obj, System.Runtime.InteropServices.GCHandleType.Pinned)
+		ptrThing = hThing.AddrOfPinnedObject()
+		iPtr = ptrThing.ToInt32()
+		hThing.Free()
+		
+		MyStrPtr = iPtr
+	End Function
+End Class

@@ -16,7 +16,7 @@ Friend Class Dialog1
     Public Interface_Renamed As Integer
     Public Collection As Integer
 
-    Private Declare Function Open2 Lib "UsbHidApi.dll" Alias "Open" (ByVal VendorID As Integer, ByVal ProductID As Integer, ByRef Manufacturer As String, ByRef SerialNumber As String, ByRef DeviceName As String, ByVal bAsync As Integer) As Integer
+    Private Declare Function Open2 Lib "UsbHidApi.dll" Alias "Open" (ByVal VendorID As Integer, ByVal ProductID As Integer, <MarshalAs(UnmanagedType.LPStr)> ByRef Manufacturer As String, <MarshalAs(UnmanagedType.LPStr)> ByRef SerialNumber As String, <MarshalAs(UnmanagedType.LPStr)> ByRef DeviceName As String, ByVal bAsync As Integer) As Integer
     Private Declare Sub CloseWrite Lib "UsbHidApi.dll" ()
     Private Declare Sub CloseRead Lib "UsbHidApi.dll" ()
     Private Declare Function Read Lib "UsbHidApi.dll" (ByRef pBuf As Byte) As Integer

@@ -13,14 +13,14 @@ Friend Class Form1
 	Private Const MAX_DEVICES As Short = 10
 
 	''' <summary>
-	''' Nine Integer fields in this order. GetList receives DList(0) by reference and fills
-	''' consecutive elements, so adding, removing or reordering fields shifts every entry after the
-	''' first.
+	''' Nine fields in this order: three full-width name buffer addresses, then six Integers.
+	''' GetList receives DList(0) by reference and fills consecutive elements, so adding, removing
+	''' or reordering fields shifts every entry after the first.
 	''' </summary>
 	Private Structure mdeviceList
-		Dim DeviceName As Integer
-		Dim Manufacturer As Integer
-		Dim SerialNumber As Integer
+		Dim DeviceName As System.IntPtr
+		Dim Manufacturer As System.IntPtr
+		Dim SerialNumber As System.IntPtr
 		Dim VendorID As Integer
 		Dim ProductID As Integer
 		Dim InputReportLen As Integer
@@ -42,6 +42,7 @@ Friend Class Form1
 
 	Dim Interfaces(MAX_DEVICES) As Integer
 	Dim Collections(MAX_DEVICES) As Integer
+	Dim hThings As New System.Collections.Generic.List(Of System.Runtime.InteropServices.GCHandle)
 
 	Public VendorID As Integer
 	Public ProductID As Integer
@@ -69,7 +70,7 @@ Friend Class Form1
 	''' </summary>
 	Private Declare Function Open2 Lib "UsbHidApi.dll" Alias "Open" (ByVal VendorID As Integer, ByVal ProductID As Integer, ByRef Manufacturer As String, ByRef SerialNumber As String, ByRef DeviceName As String, ByVal bAsync As Integer) As Integer
 
-	Private Declare Function GetList Lib "UsbHidApi.dll" (ByVal VendorID As Integer, ByVal ProductID As Integer, ByRef Manufacturer As String, ByRef SerialNumber As String, ByRef DeviceName As String, ByRef DeviceList As mdeviceList, ByVal MaxDevices As Integer) As Integer
+	Private Declare Function GetList Lib "UsbHidApi.dll" (ByVal VendorID As Integer, ByVal ProductID As Integer, <MarshalAs(UnmanagedType.LPStr)> ByRef Manufacturer As String, <MarshalAs(UnmanagedType.LPStr)> ByRef SerialNumber As String, <MarshalAs(UnmanagedType.LPStr)> ByRef DeviceName As String, ByRef DeviceList As mdeviceList, ByVal MaxDevices As Integer) As Integer
 
 	Private Declare Sub SetCollection Lib "UsbHidApi.dll" (ByVal col As System.Object)
 	Private Declare Function GetCollection Lib "UsbHidApi.dll" () As Integer
@@ -230,10 +231,10 @@ Friend Class Form1
 		Dim DeviceCount As Short
 		Dim I As Short
 		Dim DList(MAX_DEVICES) As mdeviceList 'Enumerated device list
-		Dim LocalManufacturer(MAX_DEVICES) As System.Text.StringBuilder
-		Dim LocalSerialNumber(MAX_DEVICES) As System.Text.StringBuilder
-		Dim LocalDeviceName(MAX_DEVICES) As System.Text.StringBuilder
-		' Each name buffer starts as 50 spaces.
+		Dim LocalManufacturer(MAX_DEVICES) As String
+		Dim LocalSerialNumber(MAX_DEVICES) As String
+		Dim LocalDeviceName(MAX_DEVICES) As String
+		' Each name buffer starts as 50 spaces, a string of its own that GetList writes into.
 		Dim LocalDevice As String = New String(" ", 50)
 		Dim LocalManu As String = New String(" ", 50)
 		Dim LocalSerial As String = New String(" ", 50)
@@ -242,15 +243,9 @@ Friend Class Form1
         Dim status As Integer
 		' The loop runs 0 to MAX_DEVICES, which covers all 11 buffers.
 		For I = 0 To MAX_DEVICES
-			LocalManufacturer(I) = New System.Text.StringBuilder
-			LocalDeviceName(I) = New System.Text.StringBuilder
-			LocalSerialNumber(I) = New System.Text.StringBuilder
-			LocalManufacturer(I).Length = 0
-			LocalDeviceName(I).Length = 0
-			LocalSerialNumber(I).Length = 0
-			LocalManufacturer(I).Append(LocalManu)
-			LocalDeviceName(I).Append(LocalDevice)
-			LocalSerialNumber(I).Append(LocalSerial)
+			LocalManufacturer(I) = New String(" ", 50)
+			LocalDeviceName(I) = New String(" ", 50)
+			LocalSerialNumber(I) = New String(" ", 50)
 		Next
 		
 		status = SetInstance(0)
@@ -274,6 +269,10 @@ Friend Class Form1
 		' GetList is told MAX_DEVICES (10) as its limit, although DList has 11 elements. The
 		' returned count decides how many slots below are read.
 		DeviceCount = GetList(VendorID, ProductID, Manufacturer, SerialNumber, DeviceName, DList(0), MAX_DEVICES)
+		For Each hThing As System.Runtime.InteropServices.GCHandle In hThings
+			hThing.Free()
+		Next
+		hThings.Clear()
 		' A count of zero or less ends the whole program, so callers of GetDevices never see 0
 		' returned.
 		If DeviceCount <= 0 Then
@@ -306,18 +305,18 @@ Friend Class Form1
 	
 	
 	''' <summary>
-	''' Returns the pinned address of obj as a 32-bit Integer. IntPtr.ToInt32 throws
-	''' OverflowException in a 64-bit process when the address does not fit.
+	''' Returns the pinned address of obj at full width. Its handle waits in hThings, so obj stays
+	''' fixed until GetDevices frees it after GetList has returned.
 	''' </summary>
-	Private Function MyStrPtr(ByVal obj As System.Object) As Integer
+	Private Function MyStrPtr(ByVal obj As System.Object) As System.IntPtr
 		Dim hThing As System.Runtime.InteropServices.GCHandle
 		Dim ptrThing As System.IntPtr
-		Dim iPtr As Integer
+		Dim iPtr As System.IntPtr
 		
 		hThing = System.Runtime.InteropServices.GCHandle.Alloc(obj, System.Runtime.InteropServices.GCHandleType.Pinned)
 		ptrThing = hThing.AddrOfPinnedObject()
-		iPtr = ptrThing.ToInt32()
-		hThing.Free()
+		iPtr = ptrThing
+		hThings.Add(hThing)
 		
 		MyStrPtr = iPtr
 	End Function

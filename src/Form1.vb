@@ -212,6 +212,7 @@ Friend Class Form1
 		Dialog1.OutputReportLen = Val(StrOutReportLen(N))
 		Dialog1.InputReportLen = Val(StrInReportLen(N))
 		Dialog1.ShowDialog() 'Show the form w/the data dialog
+		Dialog1.Dispose() 'As Unload did, so the next Open gets a fresh dialog
 		DeviceList.Focus()
 	End Sub
 

@@ -16,6 +16,8 @@ Public Class FormsTests
 
     Public Sub Dispose() Implements System.IDisposable.Dispose
         Global.UsbHidDemoVB.My.MyProject.Forms.Form1 = Nothing
+        ' Lets the windows' destruction reach the display, where the next test looks for windows.
+        System.Windows.Forms.Application.DoEvents()
     End Sub
 
     <Fact>

@@ -235,7 +235,8 @@ Friend Class Form1
 		Dim LocalManufacturer(MAX_DEVICES) As String
 		Dim LocalSerialNumber(MAX_DEVICES) As String
 		Dim LocalDeviceName(MAX_DEVICES) As String
-		' Each name buffer starts as 50 spaces, a string of its own that GetList writes into.
+		' Each name buffer starts as 50 spaces. The loop below gives each slot a string of its own,
+		' which GetList writes into.
 		Dim LocalDevice As String = New String(" ", 50)
 		Dim LocalManu As String = New String(" ", 50)
 		Dim LocalSerial As String = New String(" ", 50)

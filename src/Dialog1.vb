@@ -101,13 +101,13 @@ Friend Class Dialog1
 
         Status.Text = ""
         Form1.MyRefreshCmd_Click(Nothing, New System.EventArgs())
-        Buffer(0) = Val("&H" & OutputReportID(0).Text)
+        Buffer(0) = Val("&H" & OutputReportID(0).Text) And &HFF
         SourceArray = Split(WriteBuffer(1).Text, " ")
         For X = 0 To UBound(SourceArray)
             ' Data bytes start at index 1 because index 0 holds the report ID. "1F" becomes &H1F =
-            ' 31, an empty token from a double space gives 0, and values above FF do not fit a
-            ' Byte.
-            Buffer(X + 1) = Val("&H" & SourceArray(X))
+            ' 31, an empty token from a double space gives 0, and a value above FF keeps only its
+            ' low byte, as the report ID does.
+            Buffer(X + 1) = Val("&H" & SourceArray(X)) And &HFF
         Next X
         WriteBuffer(1).Text = ""
         WriteBuffer(1).Refresh()

@@ -57,6 +57,12 @@ Public Class FormsTests
                              Assert.StartsWith("Write completed successfully!", Dialog.Status.Text)
                              Assert.Equal("05", Dialog.OutputReportID(0).Text)
                              Assert.Equal("1F 02 AB 00 00 00 00 00 ", Dialog.WriteBuffer(1).Text)
+
+                             ' Values above FF, in either box, are sent as their low byte.
+                             WriteReport(Dialog, "105", "1FF FFFF")
+                             Assert.StartsWith("Write completed successfully!", Dialog.Status.Text)
+                             Assert.Equal("05", Dialog.OutputReportID(0).Text)
+                             Assert.Equal("FF FF 00 00 00 00 00 00 ", Dialog.WriteBuffer(1).Text)
                          End Sub)
     End Sub
 

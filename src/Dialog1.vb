@@ -92,7 +92,7 @@ Friend Class Dialog1
 
     Private Sub SendData()
         Dim SourceArray() As String
-        Dim X, R, I, Res As Short
+        Dim X, I, Res As Short
         ' Buffer(1000) holds 1001 bytes, indexes 0 to 1000.
         Dim Buffer(1000) As Byte
         For X = 0 To 999
@@ -139,7 +139,7 @@ Friend Class Dialog1
             ' at index 0, then the data bytes.
             Res = Write2(Buffer(0))
             I = I + 1
-        Loop While I < 20 And (Not (R = 9) Or Not (Res = 9))
+        Loop While I < 20 And Res = 0
         ' Only a zero result is reported as failure; any other value counts as success.
         If Res = 0 Then
             Status.Text = "Write failed!" & vbNewLine

@@ -55,6 +55,7 @@ Public Class FormsTests
         OpenRow(Form, 0, Sub(Dialog)
                              WriteReport(Dialog, "5", "1F 2 ab")
                              Assert.StartsWith("Write completed successfully!", Dialog.Status.Text)
+                             Assert.Contains("Write/Read attempts: 1" & vbNewLine, Dialog.Status.Text)
                              Assert.Equal("05", Dialog.OutputReportID(0).Text)
                              Assert.Equal("1F 02 AB 00 00 00 00 00 ", Dialog.WriteBuffer(1).Text)
 

@@ -283,12 +283,12 @@ Friend Class Form1
 		End If
 		
 		For I = 0 To DeviceCount - 1
-			' Unicode.GetBytes yields two bytes per character and ASCII.GetString turns each byte
-			' back into one character. For example, "A" becomes bytes 41 00 and then "A" followed
-			' by a NUL, and a 50-character buffer becomes 100 characters.
-			LocalSerial = System.Text.UnicodeEncoding.ASCII.GetString(System.Text.UnicodeEncoding.Unicode.GetBytes(LocalSerialNumber(I).ToString))
-			LocalManu = System.Text.UnicodeEncoding.ASCII.GetString(System.Text.UnicodeEncoding.Unicode.GetBytes(LocalManufacturer(I).ToString))
-			LocalDevice = System.Text.UnicodeEncoding.ASCII.GetString(System.Text.UnicodeEncoding.Unicode.GetBytes(LocalDeviceName(I).ToString))
+			' GetList wrote each name into its buffer as ANSI bytes ended by a NUL. Unicode.GetBytes
+			' gives those bytes back and ASCII.GetString turns each into one character; the name is
+			' what stands before the NUL, not the 100 characters of the whole buffer.
+			LocalSerial = System.Text.UnicodeEncoding.ASCII.GetString(System.Text.UnicodeEncoding.Unicode.GetBytes(LocalSerialNumber(I).ToString)).Split(ChrW(0))(0)
+			LocalManu = System.Text.UnicodeEncoding.ASCII.GetString(System.Text.UnicodeEncoding.Unicode.GetBytes(LocalManufacturer(I).ToString)).Split(ChrW(0))(0)
+			LocalDevice = System.Text.UnicodeEncoding.ASCII.GetString(System.Text.UnicodeEncoding.Unicode.GetBytes(LocalDeviceName(I).ToString)).Split(ChrW(0))(0)
 			StrDeviceName(I) = LocalDevice
 			StrManufacturer(I) = LocalManu
 			StrSerialNumber(I) = LocalSerial

@@ -13,11 +13,11 @@ Friend Module Devices
         Return Path
     End Function
 
-    ''' <summary>The texts of a row of Form1's list as a ListView shows them, up to the first NUL.</summary>
+    ''' <summary>The texts of a row of Form1's list.</summary>
     Public Function Row(ByVal Form As Global.UsbHidDemoVB.Form1, ByVal Index As Integer) As String()
         Dim Texts As New System.Collections.Generic.List(Of String)
         For Each SubItem As System.Windows.Forms.ListViewItem.ListViewSubItem In Form.DeviceList.Items(Index).SubItems
-            Texts.Add(SubItem.Text.Split(ChrW(0))(0))
+            Texts.Add(SubItem.Text)
         Next
         Return Texts.ToArray()
     End Function

@@ -81,7 +81,7 @@ Partial Class Dialog1
 		Me._OutputReportID_0 = New System.Windows.Forms.TextBox
 		Me._Label4_0 = New System.Windows.Forms.Label
 		Me._Label2_0 = New System.Windows.Forms.Label
-		Me.CancelButton_Renamed = New Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+		Me.Cancel = New Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
 		Me.DevName = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(components)
 		Me.Frame1 = New Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray(components)
 		Me.InRptLen = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(components)
@@ -100,7 +100,7 @@ Partial Class Dialog1
 		Me._Frame1_0.SuspendLayout()
 		Me.SuspendLayout()
 		Me.ToolTip1.Active = True
-		CType(Me.CancelButton_Renamed, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Cancel, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.DevName, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.Frame1, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.InRptLen, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -672,7 +672,7 @@ Partial Class Dialog1
 		Me._Frame1_0.Controls.Add(_OutputReportID_0)
 		Me._Frame1_0.Controls.Add(_Label4_0)
 		Me._Frame1_0.Controls.Add(_Label2_0)
-		Me.CancelButton_Renamed.SetIndex(_CancelButton_0, CType(0, Short))
+		Me.Cancel.SetIndex(_CancelButton_0, CType(0, Short))
 		Me.DevName.SetIndex(_DevName_1, CType(1, Short))
 		Me.Frame1.SetIndex(_Frame1_2, CType(2, Short))
 		Me.Frame1.SetIndex(_Frame1_1, CType(1, Short))
@@ -704,14 +704,14 @@ Partial Class Dialog1
 		CType(Me.InRptLen, System.ComponentModel.ISupportInitialize).EndInit()
 		CType(Me.Frame1, System.ComponentModel.ISupportInitialize).EndInit()
 		CType(Me.DevName, System.ComponentModel.ISupportInitialize).EndInit()
-		CType(Me.CancelButton_Renamed, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Cancel, System.ComponentModel.ISupportInitialize).EndInit()
 		Me._Frame1_2.ResumeLayout(False)
 		Me._Frame1_1.ResumeLayout(False)
 		Me._Frame1_0.ResumeLayout(False)
 		Me.ResumeLayout(False)
 		Me.PerformLayout()
 	End Sub
-	Public WithEvents CancelButton_Renamed As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+	Public WithEvents Cancel As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
 	Public WithEvents DevName As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
 	Public WithEvents Frame1 As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
 	Public WithEvents InRptLen As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray

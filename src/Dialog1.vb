@@ -13,22 +13,22 @@ Friend Class Dialog1
     Public SerialNumber As String
     Public InputReportLen As Integer
     Public OutputReportLen As Integer
-    Public Interface_Renamed As Integer
+    Public [Interface] As Integer
     Public Collection As Integer
 
-    Private Declare Function Open2 Lib "UsbHidApi.dll" Alias "Open" (ByVal VendorID As Integer, ByVal ProductID As Integer, <MarshalAs(UnmanagedType.LPStr)> ByRef Manufacturer As String, <MarshalAs(UnmanagedType.LPStr)> ByRef SerialNumber As String, <MarshalAs(UnmanagedType.LPStr)> ByRef DeviceName As String, ByVal bAsync As Integer) As Integer
+    Private Declare Function Open Lib "UsbHidApi.dll" (ByVal VendorID As Integer, ByVal ProductID As Integer, <MarshalAs(UnmanagedType.LPStr)> ByRef Manufacturer As String, <MarshalAs(UnmanagedType.LPStr)> ByRef SerialNumber As String, <MarshalAs(UnmanagedType.LPStr)> ByRef DeviceName As String, ByVal bAsync As Integer) As Integer
     Private Declare Sub CloseWrite Lib "UsbHidApi.dll" ()
     Private Declare Sub CloseRead Lib "UsbHidApi.dll" ()
     Private Declare Function Read Lib "UsbHidApi.dll" (ByRef pBuf As Byte) As Integer
-    Private Declare Function Write2 Lib "UsbHidApi.dll" Alias "Write" (ByRef pBuf As Byte) As Integer
+    Private Declare Function Write Lib "UsbHidApi.dll" (ByRef pBuf As Byte) As Integer
     Private Declare Sub SetCollection Lib "UsbHidApi.dll" (ByVal col As Integer)
     Private Declare Function GetCollection Lib "UsbHidApi.dll" () As Integer
     Private Declare Sub SetInterface Lib "UsbHidApi.dll" (ByVal iface As Integer)
     Private Declare Function GetInterface Lib "UsbHidApi.dll" () As Integer
     Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 
-    Private Sub CancelButton_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CancelButton_Renamed.Click
-        Dim Index As Short = CancelButton_Renamed.GetIndex(eventSender)
+    Private Sub Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cancel.Click
+        Dim Index As Short = Cancel.GetIndex(eventSender)
         ' Both the read and the write side are closed before the form closes, matching the Open
         ' done in Load.
         CloseRead()
@@ -58,7 +58,7 @@ Friend Class Dialog1
 
         'The VB6 function SetInterface needs to come before
         'SetCollection because SetInterface clears the collection setting 
-        SetInterface(Interface_Renamed)
+        SetInterface([Interface])
         'Use SetCollection if you have multiple HID collections with the same VendorID and
         'ProductID and you need to communicate with other than the first device.  Typically
         'not required.
@@ -66,7 +66,7 @@ Friend Class Dialog1
 
         Dim Res As Short
         ' True is passed here as the Integer -1.
-        Res = Open2(VendorID, ProductID, Manufacturer, SerialNumber, DeviceName, True)
+        Res = Open(VendorID, ProductID, Manufacturer, SerialNumber, DeviceName, True)
         ' Any result but 1 disables Send, so SendData and ReadData never run without an open
         ' device.
         If Res <> 1 Then
@@ -137,7 +137,7 @@ Friend Class Dialog1
         Do
             ' Passing Buffer(0) by reference hands the DLL the start of the array: the report ID
             ' at index 0, then the data bytes.
-            Res = Write2(Buffer(0))
+            Res = Write(Buffer(0))
             I = I + 1
         Loop While I < 20 And Res = 0
         ' Only a zero result is reported as failure; any other value counts as success.

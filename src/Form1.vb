@@ -25,7 +25,7 @@ Friend Class Form1
 		Dim ProductID As Integer
 		Dim InputReportLen As Integer
 		Dim OutputReportLen As Integer
-		Dim Interface_Renamed As Integer
+		Dim [Interface] As Integer
 		Dim Collection As Integer
 	End Structure
 
@@ -53,14 +53,14 @@ Friend Class Form1
 	Public OutputReportLen As Integer
 	Public bAsync As Integer
 
-	Private Declare Function SetInstance Lib "UsbHidApi" (ByVal val_Renamed As Integer) As Integer
+	Private Declare Function SetInstance Lib "UsbHidApi" (ByVal val As Integer) As Integer
 
 	Private Declare Function GetLibVersion Lib "UsbHidApi.dll" (ByRef pBuf As String) As Integer
 	Private Declare Sub CloseWrite Lib "UsbHidApi.dll" ()
 	Private Declare Sub CloseRead Lib "UsbHidApi.dll" ()
 
 	Private Declare Function Read Lib "UsbHidApi.dll" (ByRef pBuf As Byte) As Integer
-	Private Declare Function Write2 Lib "UsbHidApi.dll" Alias "Write" (ByRef pBuf As Byte) As Integer
+	Private Declare Function Write Lib "UsbHidApi.dll" (ByRef pBuf As Byte) As Integer
 
 	Private Declare Sub ShowVersion Lib "UsbHidApi.dll" ()
 	Private Declare Sub GetReportLengths Lib "UsbHidApi.dll" (ByRef inlen As Integer, ByRef outlen As Integer)
@@ -68,7 +68,7 @@ Friend Class Form1
 	''' <summary>
 	''' A Declare with no Ansi or Unicode keyword marshals its String arguments as ANSI.
 	''' </summary>
-	Private Declare Function Open2 Lib "UsbHidApi.dll" Alias "Open" (ByVal VendorID As Integer, ByVal ProductID As Integer, ByRef Manufacturer As String, ByRef SerialNumber As String, ByRef DeviceName As String, ByVal bAsync As Integer) As Integer
+	Private Declare Function Open Lib "UsbHidApi.dll" (ByVal VendorID As Integer, ByVal ProductID As Integer, ByRef Manufacturer As String, ByRef SerialNumber As String, ByRef DeviceName As String, ByVal bAsync As Integer) As Integer
 
 	Private Declare Function GetList Lib "UsbHidApi.dll" (ByVal VendorID As Integer, ByVal ProductID As Integer, <MarshalAs(UnmanagedType.LPStr)> ByRef Manufacturer As String, <MarshalAs(UnmanagedType.LPStr)> ByRef SerialNumber As String, <MarshalAs(UnmanagedType.LPStr)> ByRef DeviceName As String, ByRef DeviceList As mdeviceList, ByVal MaxDevices As Integer) As Integer
 
@@ -202,7 +202,7 @@ Friend Class Form1
 		
 		' Everything the dialog needs is copied into its fields before ShowDialog, and the dialog
 		' reads them after it opens.
-		Dialog1.Interface_Renamed = Interfaces(N)
+		Dialog1.Interface = Interfaces(N)
 		Dialog1.Collection = Collections(N)
 		Dialog1.VendorID = Val(StrVendorID(N))
 		Dialog1.ProductID = Val(StrProductID(N))
@@ -298,7 +298,7 @@ Friend Class Form1
 			StrProductID(I) = Str(DList(I).ProductID)
 			StrInReportLen(I) = Str(DList(I).InputReportLen)
 			StrOutReportLen(I) = Str(DList(I).OutputReportLen)
-			Interfaces(I) = DList(I).Interface_Renamed
+			Interfaces(I) = DList(I).Interface
 			Collections(I) = DList(I).Collection
         Next
 		

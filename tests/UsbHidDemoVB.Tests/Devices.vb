@@ -44,7 +44,7 @@ Friend Module Devices
                    Catch ex As System.Exception
                        Failure = System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
                    End Try
-                   Dialog.CancelButton_Renamed(0).PerformClick()
+                   Dialog.Cancel(0).PerformClick()
                End Sub
         AddHandler System.Windows.Forms.Application.Idle, Idle
         ClickRow(Form, Index)

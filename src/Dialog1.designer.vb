@@ -50,7 +50,6 @@ Partial Class Dialog1
 	'It can be modified using the Windows Form Designer.
 	'Do not modify it using the code editor.
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
-		Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Dialog1))
 		Me.components = New System.ComponentModel.Container
 		Me.ToolTip1 = New System.Windows.Forms.ToolTip(components)
 		Me._OutRptLen_4 = New System.Windows.Forms.TextBox

@@ -28,7 +28,6 @@ Friend Class Dialog1
     Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 
     Private Sub Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cancel.Click
-        Dim Index As Short = Cancel.GetIndex(eventSender)
         ' Both the read and the write side are closed before the form closes, matching the Open
         ' done in Load.
         CloseRead()

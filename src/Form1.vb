@@ -190,7 +190,6 @@ Friend Class Form1
 	''' order 0, 1, 2 and so on.
 	''' </summary>
 	Private Sub OpenDev_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OpenDev.Click
-		Dim Index As Short = OpenDev.GetIndex(eventSender)
 		Dim N As Short
 		
 		'N = the currently chosen listview index in the device list box
@@ -220,7 +219,6 @@ Friend Class Form1
 	''' End stops the process at once, and form closing events do not run.
 	''' </summary>
 	Private Sub Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cancel.Click
-		Dim Index As Short = Cancel.GetIndex(eventSender)
 		End
 	End Sub
 

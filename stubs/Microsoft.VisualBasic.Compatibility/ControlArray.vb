@@ -9,7 +9,6 @@ Public Class ControlArray(Of T As System.Windows.Forms.Control)
     Inherits System.ComponentModel.Component
     Implements System.ComponentModel.ISupportInitialize
 
-    Private ReadOnly Indexes As New System.Collections.Generic.Dictionary(Of T, Short)
     Private ReadOnly Controls As New System.Collections.Generic.Dictionary(Of Short, T)
 
     Public Event Click As System.EventHandler
@@ -28,14 +27,9 @@ Public Class ControlArray(Of T As System.Windows.Forms.Control)
     End Sub
 
     Public Sub SetIndex(ByVal Control As T, ByVal Index As Short)
-        Indexes(Control) = Index
         Controls(Index) = Control
         AddHandler Control.Click, AddressOf Control_Click
     End Sub
-
-    Public Function GetIndex(ByVal Control As T) As Short
-        Return Indexes(Control)
-    End Function
 
     Default Public ReadOnly Property Item(ByVal Index As Short) As T
         Get

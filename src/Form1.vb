@@ -42,7 +42,7 @@ Friend Class Form1
 
 	Dim Interfaces(MAX_DEVICES) As Integer
 	Dim Collections(MAX_DEVICES) As Integer
-	Dim hThings As New System.Collections.Generic.List(Of System.Runtime.InteropServices.GCHandle)
+	Dim PinnedHandles As New System.Collections.Generic.List(Of System.Runtime.InteropServices.GCHandle)
 
 	Public VendorID As Integer
 	Public ProductID As Integer
@@ -233,15 +233,9 @@ Friend Class Form1
 		Dim LocalManufacturer(MAX_DEVICES) As String
 		Dim LocalSerialNumber(MAX_DEVICES) As String
 		Dim LocalDeviceName(MAX_DEVICES) As String
-		' Each name buffer starts as 50 spaces. The loop below gives each slot a string of its own,
-		' which GetList writes into.
-		Dim LocalDevice As String = New String(" ", 50)
-		Dim LocalManu As String = New String(" ", 50)
-		Dim LocalSerial As String = New String(" ", 50)
-        Dim temp As Microsoft.VisualBasic.Compatibility.VB6.FixedLengthString = New Microsoft.VisualBasic.Compatibility.VB6.FixedLengthString(20)
-
         Dim status As Integer
-		' The loop runs 0 to MAX_DEVICES, which covers all 11 buffers.
+		' Each name buffer starts as 50 spaces. The loop gives each slot a string of its own, which
+		' GetList writes into, and runs 0 to MAX_DEVICES, which covers all 11 buffers.
 		For I = 0 To MAX_DEVICES
 			LocalManufacturer(I) = New String(" ", 50)
 			LocalDeviceName(I) = New String(" ", 50)
@@ -261,18 +255,18 @@ Friend Class Form1
 			StrDeviceName(I) = "                                                  "
 			StrManufacturer(I) = "                                                  "
 			StrSerialNumber(I) = "                                                  "
-			DList(I).DeviceName = MyStrPtr(LocalDeviceName(I).ToString())
-			DList(I).Manufacturer = MyStrPtr(LocalManufacturer(I).ToString())
-			DList(I).SerialNumber = MyStrPtr(LocalSerialNumber(I).ToString())
+			DList(I).DeviceName = MyStrPtr(LocalDeviceName(I))
+			DList(I).Manufacturer = MyStrPtr(LocalManufacturer(I))
+			DList(I).SerialNumber = MyStrPtr(LocalSerialNumber(I))
 		Next
 		
 		' GetList is told MAX_DEVICES (10) as its limit, although DList has 11 elements. The
 		' returned count decides how many slots below are read.
 		DeviceCount = GetList(VendorID, ProductID, Manufacturer, SerialNumber, DeviceName, DList(0), MAX_DEVICES)
-		For Each hThing As System.Runtime.InteropServices.GCHandle In hThings
-			hThing.Free()
+		For Each PinnedHandle As System.Runtime.InteropServices.GCHandle In PinnedHandles
+			PinnedHandle.Free()
 		Next
-		hThings.Clear()
+		PinnedHandles.Clear()
 		' A count of zero or less ends the whole program, so callers of GetDevices never see 0
 		' returned.
 		If DeviceCount <= 0 Then
@@ -284,12 +278,9 @@ Friend Class Form1
 			' GetList wrote each name into its buffer as ANSI bytes ended by a NUL. Unicode.GetBytes
 			' gives those bytes back and ASCII.GetString turns each into one character; the name is
 			' what stands before the NUL, not the 100 characters of the whole buffer.
-			LocalSerial = System.Text.UnicodeEncoding.ASCII.GetString(System.Text.UnicodeEncoding.Unicode.GetBytes(LocalSerialNumber(I).ToString)).Split(ChrW(0))(0)
-			LocalManu = System.Text.UnicodeEncoding.ASCII.GetString(System.Text.UnicodeEncoding.Unicode.GetBytes(LocalManufacturer(I).ToString)).Split(ChrW(0))(0)
-			LocalDevice = System.Text.UnicodeEncoding.ASCII.GetString(System.Text.UnicodeEncoding.Unicode.GetBytes(LocalDeviceName(I).ToString)).Split(ChrW(0))(0)
-			StrDeviceName(I) = LocalDevice
-			StrManufacturer(I) = LocalManu
-			StrSerialNumber(I) = LocalSerial
+			StrSerialNumber(I) = System.Text.Encoding.ASCII.GetString(System.Text.Encoding.Unicode.GetBytes(LocalSerialNumber(I))).Split(ChrW(0))(0)
+			StrManufacturer(I) = System.Text.Encoding.ASCII.GetString(System.Text.Encoding.Unicode.GetBytes(LocalManufacturer(I))).Split(ChrW(0))(0)
+			StrDeviceName(I) = System.Text.Encoding.ASCII.GetString(System.Text.Encoding.Unicode.GetBytes(LocalDeviceName(I))).Split(ChrW(0))(0)
 			' Str puts a leading space before non-negative numbers, so 1240 becomes " 1240".
 			' OpenDev_Click turns the text back into a number with Val.
 			StrVendorID(I) = Str(DList(I).VendorID)
@@ -305,19 +296,15 @@ Friend Class Form1
 	
 	
 	''' <summary>
-	''' Returns the pinned address of obj at full width. Its handle waits in hThings, so obj stays
-	''' fixed until GetDevices frees it after GetList has returned.
+	''' Returns the pinned address of obj at full width. Its handle waits in PinnedHandles, so obj
+	''' stays fixed until GetDevices frees it after GetList has returned.
 	''' </summary>
 	Private Function MyStrPtr(ByVal obj As System.Object) As System.IntPtr
-		Dim hThing As System.Runtime.InteropServices.GCHandle
-		Dim ptrThing As System.IntPtr
-		Dim iPtr As System.IntPtr
+		Dim PinnedHandle As System.Runtime.InteropServices.GCHandle
 		
-		hThing = System.Runtime.InteropServices.GCHandle.Alloc(obj, System.Runtime.InteropServices.GCHandleType.Pinned)
-		ptrThing = hThing.AddrOfPinnedObject()
-		iPtr = ptrThing
-		hThings.Add(hThing)
+		PinnedHandle = System.Runtime.InteropServices.GCHandle.Alloc(obj, System.Runtime.InteropServices.GCHandleType.Pinned)
+		PinnedHandles.Add(PinnedHandle)
 		
-		MyStrPtr = iPtr
+		MyStrPtr = PinnedHandle.AddrOfPinnedObject()
 	End Function
 End Class

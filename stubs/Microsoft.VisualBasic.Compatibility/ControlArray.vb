@@ -1,5 +1,5 @@
 ' Stand-in for the parts of the VB6 compatibility library (Microsoft.VisualBasic.Compatibility.VB6)
-' that the forms use, which cannot be had here: control arrays and FixedLengthString.
+' that the forms use, which cannot be had here: control arrays.
 
 ''' <summary>
 ''' A VB6 control array: controls put in by SetIndex under a Short index, each of whose Click

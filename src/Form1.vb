@@ -87,8 +87,7 @@ Friend Class Form1
 		NumDevices = GetDevices()
 		If NumDevices > 0 Then
 			For I = 0 To NumDevices - 1
-				ItemX = Me.DeviceList.Items.Add("hello")
-				ItemX.Text = StrDeviceName(I)
+				ItemX = Me.DeviceList.Items.Add(StrDeviceName(I))
                 If (ItemX.SubItems.Count > 1) Then
                     ItemX.SubItems.Item(1).Text = StrManufacturer(I)
                 Else
@@ -147,8 +146,7 @@ Friend Class Form1
 				' false and the Insert branch runs. Subitem indexes 1 to 6 must follow the column
 				' header order: manufacturer, vendor, product, serial, input length, output
 				' length.
-				ItemX = Me.DeviceList.Items.Add("hello")
-				ItemX.Text = StrDeviceName(I)
+				ItemX = Me.DeviceList.Items.Add(StrDeviceName(I))
                 If (ItemX.SubItems.Count > 1) Then
                     ItemX.SubItems.Item(1).Text = StrManufacturer(I)
                 Else
